@@ -1,0 +1,25 @@
+Public Class frmMain
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles benExit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnCalculate.Click
+        ' Uses the default instance, so repeated clicks reuse one form instead of opening copies.
+        frmCalculate.Show()
+        ' Hidden, not closed, so this form stays alive.
+        Me.Hide()
+
+    End Sub
+
+    Private Sub btnSettings_Click(sender As Object, e As EventArgs) Handles btnSettings.Click
+        frmSettings.Show()
+        Me.Hide()
+    End Sub
+
+    Private Sub btnHelp_Click(sender As Object, e As EventArgs) Handles btnHelp.Click
+        frmDescription.Show()
+        Me.Hide()
+
+    End Sub
+End Class
