@@ -10,7 +10,7 @@ Public Class frmCalculate
         lbl180Table.Hide()
     End Sub
 
-    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles txtP.TextChanged
+    Private Sub txtP_TextChanged(sender As Object, e As EventArgs) Handles txtP.TextChanged
         ' Val turns empty or non-numeric text into 0.
         P = Val(txtP.Text)
     End Sub
@@ -56,16 +56,16 @@ Public Class frmCalculate
         lblResult.Text = 0
     End Sub
 
-    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnBack.Click
+    Private Sub btnBack_Click(sender As Object, e As EventArgs) Handles btnBack.Click
         Me.Hide()
         frmMain.Show()
     End Sub
 
-    Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles pbx90Table.Click
+    Private Sub pbx90Table_Click(sender As Object, e As EventArgs) Handles pbx90Table.Click
 
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbQual.SelectedIndexChanged
+    Private Sub cmbQual_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbQual.SelectedIndexChanged
         ' Both tables sit at the same spot, so only one pair is shown at a time.
         If cmbQual.SelectedIndex = 0 Then
             pbx90Table.Show()

@@ -1,10 +1,10 @@
 Public Class frmMain
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles benExit.Click
+    Private Sub benExit_Click(sender As Object, e As EventArgs) Handles benExit.Click
         Me.Close()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnCalculate.Click
+    Private Sub btnCalculate_Click(sender As Object, e As EventArgs) Handles btnCalculate.Click
         ' Uses the default instance, so repeated clicks reuse one form instead of opening copies.
         frmCalculate.Show()
         ' Hidden, not closed, so this form stays alive.

@@ -30,7 +30,7 @@ Public Class frmSettings
         frmAmountError2.BackColor = Control.DefaultBackColor
     End Sub
 
-    Private Sub rdbGrey_CheckedChanged(sender As Object, e As EventArgs) Handles rdbGray.CheckedChanged
+    Private Sub rdbGray_CheckedChanged(sender As Object, e As EventArgs) Handles rdbGray.CheckedChanged
         Me.BackColor = Color.Gray
         frmCalculate.BackColor = Color.Gray
         frmAmountError.BackColor = Color.Gray
@@ -38,10 +38,7 @@ Public Class frmSettings
         frmMain.BackColor = Color.Gray
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause, not the method name, ties this to rdbOrange.
-    ''' </summary>
-    Private Sub rdbBlue_CheckedChanged(sender As Object, e As EventArgs) Handles rdbOrange.CheckedChanged
+    Private Sub rdbOrange_CheckedChanged(sender As Object, e As EventArgs) Handles rdbOrange.CheckedChanged
         Me.BackColor = Color.Coral
         frmCalculate.BackColor = Color.Coral
         frmAmountError.BackColor = Color.Coral
@@ -49,7 +46,7 @@ Public Class frmSettings
         frmMain.BackColor = Color.Coral
     End Sub
 
-    Private Sub rdbYellow_CheckedChanged(sender As Object, e As EventArgs) Handles rdbCyan.CheckedChanged
+    Private Sub rdbCyan_CheckedChanged(sender As Object, e As EventArgs) Handles rdbCyan.CheckedChanged
         Me.BackColor = Color.Cyan
         frmCalculate.BackColor = Color.Cyan
         frmAmountError.BackColor = Color.Cyan
