@@ -29,7 +29,7 @@ Partial Class frmMain
         Me.btnCalculate = New System.Windows.Forms.Button()
         Me.btnSettings = New System.Windows.Forms.Button()
         Me.btnHelp = New System.Windows.Forms.Button()
-        Me.benExit = New System.Windows.Forms.Button()
+        Me.btnExit = New System.Windows.Forms.Button()
         Me.pcbUCAS2 = New System.Windows.Forms.PictureBox()
         Me.pcbUCAS1 = New System.Windows.Forms.PictureBox()
         CType(Me.pcbUCAS2, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -89,16 +89,16 @@ Partial Class frmMain
         Me.btnHelp.Text = "Description"
         Me.btnHelp.UseVisualStyleBackColor = False
         '
-        'benExit
+        'btnExit
         '
-        Me.benExit.BackColor = System.Drawing.Color.Turquoise
-        Me.benExit.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.benExit.Location = New System.Drawing.Point(320, 320)
-        Me.benExit.Name = "benExit"
-        Me.benExit.Size = New System.Drawing.Size(150, 50)
-        Me.benExit.TabIndex = 6
-        Me.benExit.Text = "Exit"
-        Me.benExit.UseVisualStyleBackColor = False
+        Me.btnExit.BackColor = System.Drawing.Color.Turquoise
+        Me.btnExit.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnExit.Location = New System.Drawing.Point(320, 320)
+        Me.btnExit.Name = "btnExit"
+        Me.btnExit.Size = New System.Drawing.Size(150, 50)
+        Me.btnExit.TabIndex = 6
+        Me.btnExit.Text = "Exit"
+        Me.btnExit.UseVisualStyleBackColor = False
         '
         'pcbUCAS2
         '
@@ -127,7 +127,7 @@ Partial Class frmMain
         Me.ClientSize = New System.Drawing.Size(784, 461)
         Me.Controls.Add(Me.pcbUCAS1)
         Me.Controls.Add(Me.pcbUCAS2)
-        Me.Controls.Add(Me.benExit)
+        Me.Controls.Add(Me.btnExit)
         Me.Controls.Add(Me.btnHelp)
         Me.Controls.Add(Me.btnSettings)
         Me.Controls.Add(Me.btnCalculate)
@@ -147,7 +147,7 @@ Partial Class frmMain
     Friend WithEvents btnCalculate As Button
     Friend WithEvents btnSettings As Button
     Friend WithEvents btnHelp As Button
-    Friend WithEvents benExit As Button
+    Friend WithEvents btnExit As Button
     Friend WithEvents pcbUCAS2 As PictureBox
     Friend WithEvents pcbUCAS1 As PictureBox
 End Class

@@ -1,6 +1,6 @@
 Public Class frmMain
 
-    Private Sub benExit_Click(sender As Object, e As EventArgs) Handles benExit.Click
+    Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
         Me.Close()
     End Sub
 

@@ -31,7 +31,7 @@ Public Class AppTests
         Dim failure = RunProgram(Sub(menu)
                                      shown = String.Join(",", menu.Visible, menu.lblName.Text, menu.pcbUCAS1.Image IsNot Nothing,
                                                          menu.pcbUCAS2.Image IsNot Nothing, menu.btnCalculate.Text,
-                                                         menu.btnSettings.Text, menu.btnHelp.Text, menu.benExit.Text)
+                                                         menu.btnSettings.Text, menu.btnHelp.Text, menu.btnExit.Text)
                                      menu.Close()
                                  End Sub)
         Assert.Null(failure)
@@ -49,7 +49,7 @@ Public Class AppTests
                                      App.Forms.frmSettings.btnBack.PerformClick()
                                      menu.btnHelp.PerformClick()
                                      App.Forms.frmDescription.Back.PerformClick()
-                                     menu.benExit.PerformClick()
+                                     menu.btnExit.PerformClick()
                                  End Sub)
         Assert.Null(failure)
         Assert.True(saved)
