@@ -34,7 +34,7 @@ Partial Class frmCalculate
         Me.lblD = New System.Windows.Forms.Label()
         Me.txtD = New System.Windows.Forms.TextBox()
         Me.lblResult = New System.Windows.Forms.Label()
-        Me.Label13 = New System.Windows.Forms.Label()
+        Me.lblPoints = New System.Windows.Forms.Label()
         Me.btnCal = New System.Windows.Forms.Button()
         Me.btnBack = New System.Windows.Forms.Button()
         Me.btnClear = New System.Windows.Forms.Button()
@@ -145,14 +145,14 @@ Partial Class frmCalculate
         Me.lblResult.Size = New System.Drawing.Size(38, 21)
         Me.lblResult.TabIndex = 28
         '
-        'Label13
+        'lblPoints
         '
-        Me.Label13.AutoSize = True
-        Me.Label13.Location = New System.Drawing.Point(89, 380)
-        Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(112, 13)
-        Me.Label13.TabIndex = 29
-        Me.Label13.Text = "Your TARIF points are"
+        Me.lblPoints.AutoSize = True
+        Me.lblPoints.Location = New System.Drawing.Point(89, 380)
+        Me.lblPoints.Name = "lblPoints"
+        Me.lblPoints.Size = New System.Drawing.Size(112, 13)
+        Me.lblPoints.TabIndex = 29
+        Me.lblPoints.Text = "Your TARIF points are"
         '
         'btnCal
         '
@@ -241,7 +241,7 @@ Partial Class frmCalculate
         Me.Controls.Add(Me.btnClear)
         Me.Controls.Add(Me.btnBack)
         Me.Controls.Add(Me.btnCal)
-        Me.Controls.Add(Me.Label13)
+        Me.Controls.Add(Me.lblPoints)
         Me.Controls.Add(Me.lblResult)
         Me.Controls.Add(Me.txtD)
         Me.Controls.Add(Me.lblD)
@@ -273,7 +273,7 @@ Partial Class frmCalculate
     Friend WithEvents lblD As Label
     Friend WithEvents txtD As TextBox
     Friend WithEvents lblResult As Label
-    Friend WithEvents Label13 As Label
+    Friend WithEvents lblPoints As Label
     Friend WithEvents btnCal As Button
     Friend WithEvents btnBack As Button
     Friend WithEvents btnClear As Button
