@@ -35,17 +35,17 @@ Public Class frmCalculate
         ElseIf cmbQual.SelectedIndex = 1 Then
             ' The 180-credit choice needs exactly 18 graded units.
             If P + M + D <> 18 Then
-                    Me.Hide()
-                    frmAmountError2.Show()
-                    txtP.Clear()
-                    txtM.Clear()
-                    txtD.Clear()
-                End If
+                Me.Hide()
+                frmAmountError2.Show()
+                txtP.Clear()
+                txtM.Clear()
+                txtD.Clear()
             End If
-            ' Each pass is worth 70 points, each merit 80 and each distinction 90. For example, 3
-            ' passes, 3 merits and 3 distinctions give 210 + 240 + 270 = 720.
-            Result = P * 70 + M * 80 + D * 90
-            lblResult.Text = Result
+        End If
+        ' Each pass is worth 70 points, each merit 80 and each distinction 90. For example, 3
+        ' passes, 3 merits and 3 distinctions give 210 + 240 + 270 = 720.
+        Result = P * 70 + M * 80 + D * 90
+        lblResult.Text = Result
 
     End Sub
 
